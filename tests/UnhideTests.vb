@@ -10,6 +10,7 @@ Public Class UnhideTests
         Next
     End Sub
 
+    ''' <summary>Which of the entries are still read-only; then removes them.</summary>
     Function StillReadOnly() As Boolean()
         Dim result As Boolean() = entries.Select(Function(e) File.GetAttributes(e).HasFlag(FileAttributes.ReadOnly)).ToArray()
         For Each entry As String In entries
