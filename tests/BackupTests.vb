@@ -14,8 +14,8 @@ Public Class BackupTests
             Assert.Equal({"Exito"}, captions)
             Assert.Equal(100, form.backups_barra.Value)
             ' archivos.ini lists each file by its path without the first two characters, the
-            ' drive letter and colon on Windows (here ":/docs/a.txt"); the copies are made at
-            ' Backup followed by that path.
+            ' drive letter and colon on Windows (here /E); the copies are made at Backup followed
+            ' by that path.
             Dim listed As String() = File.ReadAllLines(chosen & "/Backup/archivos.ini")
             Assert.Equal(onDrive.Where(Function(f) f <> Application.ExecutablePath).Select(Function(f) f.Remove(0, 2)).OrderBy(Function(f) f),
                          listed.OrderBy(Function(f) f))
@@ -31,7 +31,7 @@ Public Class BackupTests
             Assert.False(File.Exists(docs & "/b.txt"))
             Assert.Equal(onDrive.OrderBy(Function(f) f), Directory.GetFiles(Application.StartupPath, "*", SearchOption.AllDirectories).OrderBy(Function(f) f))
         End Using
-        Directory.Delete(Application.StartupPath & "/docs", True)
+        Directory.Delete(docs, True)
         Directory.Delete(chosen, True)
     End Sub
 End Class
