@@ -50,6 +50,12 @@ Public Class USB_Utilites
                 End If
                 If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\autorun.inf") Then
                     SetAttributes(Application.StartupPath & "\autorun.inf", FileAttributes.Normal)
+                    ' A folder left by an earlier patch holds the reserved-name folders, which only
+                    ' the \\.\ form removes; Shell waits for each RD before the tree is deleted.
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\nul", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\aux", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\com1", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\prn", vbHide, True)
                     My.Computer.FileSystem.DeleteDirectory(Application.StartupPath & "\autorun.inf", FileIO.DeleteDirectoryOption.DeleteAllContents)
                 End If
                 ' A folder named autorun.inf takes the name, so no file of that name can be
@@ -80,15 +86,13 @@ Public Class USB_Utilites
             If pres = MsgBoxResult.Yes Then
                 If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\autorun.inf") Then
                     ' Folders with reserved names can only be removed through the same \\.\ form,
-                    ' and only once they are gone can DeleteDirectory clear the rest of the tree.
-                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\nul", vbHide)
-                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\aux", vbHide)
-                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\com1", vbHide)
-                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\prn", vbHide)
+                    ' and only once they are gone can DeleteDirectory clear the rest of the tree, so
+                    ' Shell waits for each RD.
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\nul", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\aux", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\com1", vbHide, True)
+                    Shell("cmd /c RD \\.\" & Application.StartupPath & "\autorun.inf\prn", vbHide, True)
                     SetAttributes(Application.StartupPath & "\autorun.inf", FileAttributes.Normal)
-                    ' Shell returned without waiting for the four RD commands; this one-second
-                    ' pause gives them time to finish before the tree is deleted.
-                    System.Threading.Thread.Sleep(1000)
                     My.Computer.FileSystem.DeleteDirectory(Application.StartupPath & "\autorun.inf", FileIO.DeleteDirectoryOption.DeleteAllContents)
                 End If
                 MsgBox("Su USB ahora esta desparchado", MsgBoxStyle.Information, "Exito")
@@ -118,6 +122,7 @@ Public Class USB_Utilites
 
     Sub desinfectar_code()
         Try
+            Registro.Items.Clear()
             If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "/Recycler") Then
                 Registro.Items.Add("Virus encontrado (Recycler)")
                 ' Files, then folders, then the root are set to Normal, because DeleteDirectory
@@ -153,8 +158,8 @@ Public Class USB_Utilites
                 SetAttributes(Application.StartupPath & "/Recycled", FileAttributes.Normal)
                 My.Computer.FileSystem.DeleteDirectory(Application.StartupPath & "/Recycled", FileIO.DeleteDirectoryOption.DeleteAllContents)
             End If
-            ' This relies on the list being empty at the start. It is cleared only after the
-            ' message box, so the log is visible while that box is open.
+            ' The list is emptied at the start, since a scan that failed left its entries. It is
+            ' cleared again after the message box, so the log is visible while that box is open.
             If Registro.Items.Count = 0 Then
                 Registro.Items.Add("No se encontraron virus")
             End If
