@@ -1,7 +1,5 @@
-Imports System.Windows.Forms.FolderBrowserDialog
 Imports System.IO
 Imports System.IO.File
-Imports System.Runtime.InteropServices
 
 Public Class USB_Utilites
     Private Function ConvertBytesToMB(ByVal bytes As Long) As String
