@@ -32,7 +32,7 @@ Public Class USB_Utilites
             Next
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
@@ -72,7 +72,7 @@ Public Class USB_Utilites
             End If
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
 
@@ -97,7 +97,7 @@ Public Class USB_Utilites
             End If
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
@@ -113,7 +113,7 @@ Public Class USB_Utilites
             Next
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
@@ -165,7 +165,7 @@ Public Class USB_Utilites
             Registro.Items.Clear()
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
@@ -214,7 +214,7 @@ Public Class USB_Utilites
             End If
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
 
@@ -244,7 +244,7 @@ Public Class USB_Utilites
                 ' up across runs.
                 If alg = Application.ExecutablePath Then
                 Else
-                    My.Computer.FileSystem.WriteAllText(backup_nombre.SelectedPath & "\Backup\archivos.ini", alg.ToString.Remove(0, 2) & vbNewLine, True)
+                    My.Computer.FileSystem.WriteAllText(backup_nombre.SelectedPath & "\Backup\archivos.ini", alg.Remove(0, 2) & vbNewLine, True)
                 End If
 
             Next
@@ -264,7 +264,7 @@ Public Class USB_Utilites
             restaurar_copia.Enabled = True
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
             Registro_backups.Items.Clear()
             backups_barra.Value = 0
@@ -342,7 +342,7 @@ Public Class USB_Utilites
             End If
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
             Registro_backups.Items.Clear()
             backups_barra.Value = 0
@@ -361,7 +361,7 @@ Public Class USB_Utilites
             informacion_banner()
         Else
             MsgBox("USB Utilities debe estar en el USB", MsgBoxStyle.Critical, "Error")
-            tiempo.Interval = "1"
+            tiempo.Interval = 1
             Me.Close()
         End If
     End Sub
@@ -459,7 +459,7 @@ Public Class USB_Utilites
             End If
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
@@ -484,7 +484,7 @@ Public Class USB_Utilites
 
         Catch ex As Exception
             Me.Enabled = False
-            MsgBox(ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Me.Enabled = True
         End Try
     End Sub
