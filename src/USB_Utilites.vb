@@ -275,7 +275,7 @@ Public Class USB_Utilites
         End Try
     End Sub
 
-    Sub restarurar_backup()
+    Sub restaurar_backup()
         Try
             ' Restore first deletes every file and every top-level folder on the drive. Only then
             ' does it copy back the files listed in archivos.ini.
@@ -317,16 +317,16 @@ Public Class USB_Utilites
                 ' Backup writes archivos.ini inside its Backup subfolder, so for restore the user
                 ' must pick that Backup folder itself. Each line is a drive-relative path such as
                 ' \docs\a.txt, which is appended to both the source and the target root.
-                Dim linnn As String() = System.IO.File.ReadAllLines(backup_nombre.SelectedPath & "\archivos.ini")
-                For Each alg As String In linnn
+                Dim lineas As String() = System.IO.File.ReadAllLines(backup_nombre.SelectedPath & "\archivos.ini")
+                For Each alg As String In lineas
                     ' all2 counts every file in the backup folder, including archivos.ini, hence
                     ' the minus one. It is used only for this label.
                     archivo_actual.Text = "Archivo actual: " & pro2.ToString & "/" & (all2.Count - 1).ToString
-                    backups_barra.Value = (pro2 * 100) / linnn.Count
-                    Porcentaje.Text = "Porcentaje: " & Int(pro2 * 100 / linnn.Count).ToString & "%"
+                    backups_barra.Value = (pro2 * 100) / lineas.Count
+                    Porcentaje.Text = "Porcentaje: " & Int(pro2 * 100 / lineas.Count).ToString & "%"
                     My.Computer.FileSystem.CopyFile(backup_nombre.SelectedPath & alg, Application.StartupPath & alg, True)
                     Registro_backups.Items.Add("Archivo copiado con exito " & alg)
-                    backups_barra.Value = (pro2 * 100) / linnn.Count
+                    backups_barra.Value = (pro2 * 100) / lineas.Count
                     Application.DoEvents()
                     Threading.Thread.Sleep(500)
                     pro2 += 1
@@ -475,7 +475,7 @@ Public Class USB_Utilites
                         backups_barra.Value = 0
                         realizar_backup.Enabled = False
                         restaurar_copia.Enabled = False
-                        restarurar_backup()
+                        restaurar_backup()
                     Else
                         MsgBox("No se encontro el archivo de configuracion en la carpeta", MsgBoxStyle.Exclamation, "Advertencia")
                     End If

@@ -25,7 +25,7 @@ Public Class BackupTests
             File.WriteAllText(docs & "/b.txt", "nuevo")
             form.backup_nombre.SelectedPath = chosen & "/Backup"
             captions = Answer({DialogResult.Yes})
-            form.restarurar_backup()
+            form.restaurar_backup()
             Assert.Equal({"Backup", "Exito", "Exito"}, captions)
             Assert.Equal("antes", File.ReadAllText(docs & "/a.txt"))
             Assert.False(File.Exists(docs & "/b.txt"))
